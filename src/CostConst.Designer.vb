@@ -1,0 +1,50 @@
+Partial Class CostConst
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Number1 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number2 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number3 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number4 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number12 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number13 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number14 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit15 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number22 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number23 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number24 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit25 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number32 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number33 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number34 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit35 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number42 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number43 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number44 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit45 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number52 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number53 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number54 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit55 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number62 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number63 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number64 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit65 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number72 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number73 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number74 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit75 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number82 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number83 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number84 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit85 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number92 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number93 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number94 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit95 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number102 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit101 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number103 As GrapeCity.Win.Input.Number
+    Friend WithEvents Number104 As GrapeCity.Win.Input.Number
+    Friend WithEvents Edit105 As GrapeCity.Win.Input.Edit
+    Friend WithEvents Number112 As GrapeCity.Win.Input.Number
+End Class
