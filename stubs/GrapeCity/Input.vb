@@ -1,0 +1,288 @@
+' Stand-in for GrapeCity InputMan (GrapeCity.Win.Input), which no package registry serves.
+' Number, Edit and Combo are WinForms TextBox and ComboBox controls with the members ManagePlan's
+' forms set, call or handle; nothing else of the original library is copied or recalled here.
+Imports System.ComponentModel
+Imports System.Windows.Forms
+
+Namespace Global.GrapeCity.Win.Input
+
+    Public Enum AlignHorizontal
+        General
+        Left
+        Near
+        Center
+        Right
+        Far
+    End Enum
+
+    Public Enum AlignVertical
+        Top
+        Center
+        Middle
+        Bottom
+    End Enum
+
+    Public Enum AllowSpace
+        None
+        [Single]
+        Charm
+    End Enum
+
+    Public Enum ButtonPosition
+        [Default]
+        [Auto]
+        Normal
+        Inside
+        Outside
+        Left
+        Right
+    End Enum
+
+    Public Enum Visibility
+        [Default]
+        [Auto]
+        Automatic
+        NotShown
+        ShowAlways
+    End Enum
+
+    Public Enum KeyActions
+        NextControl
+        Tab
+    End Enum
+
+    Public Enum ExitOnLeftRightKey
+        None
+        Both
+    End Enum
+
+    Public Enum Orientation
+        Horizontal
+        Vertical
+    End Enum
+
+    ''' <summary>The keys that move the focus on, as Shortcuts.Add(key, action) registers them.</summary>
+    Public Class ShortcutCollection
+        Private ReadOnly keys As New Generic.Dictionary(Of Keys, KeyActions)
+
+        Public Sub Add(ByVal key As Keys, ByVal action As KeyActions)
+            keys(key) = action
+        End Sub
+
+        Friend Function Run(ByVal owner As Control, ByVal key As Keys) As Boolean
+            If Not keys.ContainsKey(key) Then Return False
+            Dim form As Form = owner.FindForm()
+            If form IsNot Nothing Then form.SelectNextControl(owner, True, True, True, True)
+            Return True
+        End Function
+    End Class
+
+    ''' <summary>Number pattern with the texts put before and after positive and negative values.</summary>
+    Public Class NumberFormat
+        Public ReadOnly Pattern, PositivePrefix, PositiveSuffix, NegativePrefix, NegativeSuffix As String
+
+        Public Sub New(ByVal pattern As String, ByVal positivePrefix As String, ByVal positiveSuffix As String,
+                       ByVal negativePrefix As String, ByVal negativeSuffix As String, ByVal zero As String, ByVal null As String)
+            Me.Pattern = pattern
+            Me.PositivePrefix = positivePrefix.Replace("\\", "\")
+            Me.PositiveSuffix = positiveSuffix
+            Me.NegativePrefix = negativePrefix.Replace("\\", "\")
+            Me.NegativeSuffix = negativeSuffix
+        End Sub
+
+        Public Function Apply(ByVal value As Decimal) As String
+            If value < 0 Then Return NegativePrefix & (-value).ToString(Pattern) & NegativeSuffix
+            Return PositivePrefix & value.ToString(Pattern) & PositiveSuffix
+        End Function
+    End Class
+
+    Public Class DropDown
+        Public Sub New(ByVal position As ButtonPosition, ByVal flat As Boolean, ByVal visible As Visibility, ByVal style As FlatStyle)
+        End Sub
+    End Class
+
+    Public Class Spin
+        Public Sub New(ByVal orientation As Orientation, ByVal increment As Integer, ByVal wrap As Boolean, ByVal allowSpin As Boolean,
+                       ByVal position As ButtonPosition, ByVal flat As Boolean, ByVal visible As Visibility, ByVal style As FlatStyle)
+        End Sub
+    End Class
+
+    Public Class DropDownCalculator
+        Public BackColor As System.Drawing.Color
+        Public Size As System.Drawing.Size
+    End Class
+
+    ''' <summary>Text box base shared by Number and Edit.</summary>
+    Public MustInherit Class InputBox
+        Inherits TextBox
+        Implements ISupportInitialize
+
+        Public ReadOnly Property Shortcuts As New ShortcutCollection
+        Public Property ExitOnLeftRightKey As ExitOnLeftRightKey
+        Public Property TextVAlign As AlignVertical
+
+        Public Property TextHAlign As AlignHorizontal
+            Get
+                Return If(TextAlign = HorizontalAlignment.Right, AlignHorizontal.Right,
+                          If(TextAlign = HorizontalAlignment.Center, AlignHorizontal.Center, AlignHorizontal.Left))
+            End Get
+            Set(ByVal value As AlignHorizontal)
+                Select Case value
+                    Case AlignHorizontal.Center : TextAlign = HorizontalAlignment.Center
+                    Case AlignHorizontal.Right, AlignHorizontal.Far : TextAlign = HorizontalAlignment.Right
+                    Case Else : TextAlign = HorizontalAlignment.Left
+                End Select
+            End Set
+        End Property
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            If Shortcuts.Run(Me, keyData) Then Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ''' <summary>Numeric input: Value is a Decimal, or DBNull when the field is empty; ValueChanged follows each change.</summary>
+    Public Class Number
+        Inherits InputBox
+
+        Private currentValue As Object = DBNull.Value
+        Private showing As Boolean
+
+        Public Property Format As NumberFormat
+        Public Property DisplayFormat As NumberFormat
+        Public Property DropDown As DropDown
+        Public Property Spin As Spin
+        Public ReadOnly Property DropDownCalculator As New DropDownCalculator
+        Public Property MaxValue As Decimal = Decimal.MaxValue
+        Public Property MinValue As Decimal = Decimal.MinValue
+
+        Public Event ValueChanged As EventHandler
+
+        <Bindable(True)>
+        Public Property Value As Object
+            Get
+                Return currentValue
+            End Get
+            Set(ByVal newValue As Object)
+                Dim oldValue As Object = currentValue
+                If newValue Is Nothing OrElse IsDBNull(newValue) OrElse (TypeOf newValue Is String AndAlso CStr(newValue).Trim() = "") Then
+                    currentValue = DBNull.Value
+                Else
+                    currentValue = Convert.ToDecimal(newValue)
+                End If
+                ShowValue()
+                If Not Object.Equals(oldValue, currentValue) Then OnValueChanged(EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal newText As String)
+                If showing Then
+                    MyBase.Text = newText
+                Else
+                    Value = ParseText(newText)
+                End If
+            End Set
+        End Property
+
+        Protected Overridable Sub OnValueChanged(ByVal e As EventArgs)
+            RaiseEvent ValueChanged(Me, e)
+        End Sub
+
+        Private Function ParseText(ByVal s As String) As Object
+            Dim kept As New System.Text.StringBuilder
+            For Each c As Char In s
+                If Char.IsDigit(c) OrElse c = "."c OrElse c = "-"c Then kept.Append(c)
+            Next
+            Dim d As Decimal
+            If Decimal.TryParse(kept.ToString(), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, d) Then
+                Return Math.Min(Math.Max(d, MinValue), MaxValue)
+            End If
+            Return DBNull.Value
+        End Function
+
+        Private Sub ShowValue()
+            Dim fmt As NumberFormat = If(Focused, Format, DisplayFormat)
+            showing = True
+            If IsDBNull(currentValue) Then
+                MyBase.Text = ""
+            ElseIf fmt Is Nothing Then
+                MyBase.Text = CDec(currentValue).ToString()
+            Else
+                MyBase.Text = fmt.Apply(CDec(currentValue))
+            End If
+            showing = False
+        End Sub
+
+        Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+            ShowValue()
+            MyBase.OnEnter(e)
+        End Sub
+
+        ''' <summary>What was typed becomes Value before the form's Leave handlers read it.</summary>
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If Not [ReadOnly] Then
+                Dim typed As Object = ParseText(MyBase.Text)
+                If Not Object.Equals(typed, currentValue) Then Value = typed
+            End If
+            MyBase.OnLeave(e)
+            ShowValue()
+        End Sub
+    End Class
+
+    ''' <summary>Text input.</summary>
+    Public Class Edit
+        Inherits InputBox
+
+        Public Property AllowSpace As AllowSpace
+        Public Property ExitOnLastChar As Boolean
+        Public Property Format As String
+
+        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If ExitOnLastChar AndAlso Focused AndAlso TextLength >= MaxLength Then
+                FindForm()?.SelectNextControl(Me, True, True, True, True)
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>Drop-down list input.</summary>
+    Public Class Combo
+        Inherits ComboBox
+        Implements ISupportInitialize
+
+        Public ReadOnly Property Shortcuts As New ShortcutCollection
+        Public Property TextHAlign As AlignHorizontal
+        Public Property TextVAlign As AlignVertical
+
+        Public Property Value As Object
+            Get
+                Return Text
+            End Get
+            Set(ByVal newValue As Object)
+                Text = CStr(newValue)
+            End Set
+        End Property
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            If Shortcuts.Run(Me, keyData) Then Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace

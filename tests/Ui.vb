@@ -1,0 +1,109 @@
+' Test helpers: a folder of the test's own as the working directory, and a script of steps that
+' act on the dialogs a test opens modally, as a user would.
+Imports System.Collections.Generic
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Ui
+    ''' <summary>Makes an empty folder with data\ the working directory, as the exe's folder is at start.</summary>
+    Public Function NewWorkFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ManagePlanTest" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(dir, "data"))
+        Environment.CurrentDirectory = dir
+        Return dir
+    End Function
+
+    ''' <summary>The main window as the start shows it, its Load done.</summary>
+    Public Function StartMain() As FileManage
+        NewWorkFolder()
+        Dim main As New FileManage
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Public Class Stage
+        Public Match As Func(Of Form, Boolean)
+        Public Act As Action(Of Form)
+    End Class
+
+    ''' <summary>A step acting on the first shown form of type T.</summary>
+    Public Function OnForm(Of T As Form)(ByVal act As Action(Of T)) As Stage
+        Return New Stage With {.Match = Function(f) TypeOf f Is T, .Act = Sub(f) act(CType(f, T))}
+    End Function
+
+    ''' <summary>A step answering the next message box; its text goes to the list when one is given.</summary>
+    Public Function Reply(ByVal answer As DialogResult, Optional ByVal texts As List(Of String) = Nothing) As Stage
+        Return New Stage With {.Match = Function(f) f.GetType().Name = "MessageBoxForm",
+                               .Act = Sub(f)
+                                          If texts IsNot Nothing Then texts.Add(MessageText(f))
+                                          f.DialogResult = answer
+                                      End Sub}
+    End Function
+
+    Private Function MessageText(ByVal box As Form) As String
+        For Each field As Reflection.FieldInfo In box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If field.FieldType Is GetType(String) AndAlso field.Name.ToLower().Contains("text") Then Return CStr(field.GetValue(box))
+        Next
+        Return box.Text
+    End Function
+
+    ''' <summary>Runs open (which shows a dialog modally) while the steps act in turn on the forms it shows.</summary>
+    Public Sub Run(ByVal open As Action, ByVal ParamArray steps() As Stage)
+        Dim nextStep As Integer = 0
+        Dim failure As Exception = Nothing
+        Dim started As DateTime = DateTime.Now
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                If nextStep >= steps.Length Then timer.Stop() : Return
+                If (DateTime.Now - started).TotalSeconds > 30 Then
+                    timer.Stop()
+                    failure = New TimeoutException("step " & nextStep & " found no form")
+                    CloseDialogs()
+                    Return
+                End If
+                Dim forms As New List(Of Form)
+                For Each f As Form In Application.OpenForms
+                    If f.Visible Then forms.Insert(0, f)
+                Next
+                For Each f As Form In forms
+                    Dim s As Stage = steps(nextStep)
+                    If s.Match(f) Then
+                        nextStep += 1
+                        ' Acting later, from the message loop, lets this timer go on ticking in the
+                        ' modal loop of a message box that the step opens.
+                        Dim target As Form = f
+                        target.BeginInvoke(New MethodInvoker(
+                            Sub()
+                                Try
+                                    s.Act(target)
+                                Catch ex As Exception
+                                    If failure Is Nothing Then failure = ex
+                                    timer.Stop()
+                                    CloseDialogs()
+                                End Try
+                            End Sub))
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        open()
+        timer.Stop()
+        timer.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("dialog step failed", failure)
+        Assert.Equal(steps.Length, nextStep)
+    End Sub
+
+    Private Sub CloseDialogs()
+        Dim forms As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            If f.Modal Then forms.Add(f)
+        Next
+        For i As Integer = forms.Count - 1 To 0 Step -1
+            forms(i).DialogResult = DialogResult.Cancel
+        Next
+    End Sub
+End Module
