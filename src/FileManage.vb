@@ -10,6 +10,12 @@ Public Class FileManage
     Friend WithEvents MenuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents MenuLisence As System.Windows.Forms.MenuItem
     Friend WithEvents MenuVersion As System.Windows.Forms.MenuItem
+    Friend WithEvents GridBukken As System.Windows.Forms.DataGridView
+    Friend WithEvents ButtonNew As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete As System.Windows.Forms.Button
+    Friend WithEvents ocnManagePlan As System.Data.OleDb.OleDbConnection
+    ' 物件Ｍ（物件の一覧）
+    Private tblBukken As System.Data.DataTable
 
     <STAThread()> Public Shared Sub Main()
         Application.Run(New FileManage)
@@ -27,6 +33,24 @@ Public Class FileManage
         MenuHelp = New System.Windows.Forms.MenuItem("ヘルプ(&H)", New System.Windows.Forms.MenuItem() {MenuLisence, MenuVersion})
         MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {MenuSetting, MenuHelp})
         Me.Menu = MainMenu1
+        ButtonNew = New System.Windows.Forms.Button
+        ButtonNew.Text = "新規"
+        ButtonNew.Location = New System.Drawing.Point(12, 12)
+        ButtonDelete = New System.Windows.Forms.Button
+        ButtonDelete.Text = "削除"
+        ButtonDelete.Location = New System.Drawing.Point(96, 12)
+        GridBukken = New System.Windows.Forms.DataGridView
+        GridBukken.Location = New System.Drawing.Point(12, 44)
+        GridBukken.Size = New System.Drawing.Size(536, 304)
+        GridBukken.ReadOnly = True
+        GridBukken.AllowUserToAddRows = False
+        GridBukken.AllowUserToDeleteRows = False
+        GridBukken.MultiSelect = False
+        GridBukken.RowHeadersVisible = False
+        GridBukken.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        GridBukken.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+        Me.Controls.AddRange(New Control() {ButtonNew, ButtonDelete, GridBukken})
+        ocnManagePlan = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=data\ManagePlan.mdb")
         Me.ClientSize = New System.Drawing.Size(560, 360)
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.Text = SOFT_NAME & VERSION_NO
@@ -42,30 +66,98 @@ Public Class FileManage
         NumericFmt(1) = "{0:0.00}"
         NumericFmt(2) = "{0:#,##0}"
         NumericFmt(3) = "{0:#,##0}"
+        'データベースがなければスキーマから空のデータベースを作る
+        If Not System.IO.File.Exists(System.IO.Path.Combine("data", "ManagePlan.mdb")) Then
+            Dim schema As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(FileManage).Assembly.Location), "ManagePlan.sql")
+            ocnManagePlan.Open()
+            Dim cmd As New System.Data.OleDb.OleDbCommand(System.IO.File.ReadAllText(schema), ocnManagePlan)
+            cmd.ExecuteNonQuery()
+            ocnManagePlan.Close()
+        End If
+        LoadBukken()
+    End Sub
+
+    '物件一覧の読み込み
+    Private Sub LoadBukken()
+        Dim oda As New System.Data.OleDb.OleDbDataAdapter
+        oda.SelectCommand = New System.Data.OleDb.OleDbCommand("SELECT [Index], 物件名 FROM 物件Ｍ ORDER BY [Index]", ocnManagePlan)
+        GridBukken.DataSource = Nothing
+        tblBukken = New System.Data.DataTable
+        oda.Fill(tblBukken)
+        GridBukken.DataSource = tblBukken
+        SelectBukken()
+    End Sub
+
+    'グリッドの選択位置を物件の選択とする
+    Private Sub SelectBukken() Handles GridBukken.SelectionChanged
+        If GridBukken.CurrentRow Is Nothing Then
+            SelectIndex = 0
+            Bukkenmei = ""
+        Else
+            Dim row As System.Data.DataRowView = CType(GridBukken.CurrentRow.DataBoundItem, System.Data.DataRowView)
+            SelectIndex = CLng(row("Index"))
+            Bukkenmei = CStr(row("物件名"))
+        End If
+    End Sub
+
+    '新規物件の登録
+    Private Sub ButtonNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonNew.Click
+        Dim name As String = InputBox("物件名を入力して下さい。", "新規")
+        If name = "" Then Exit Sub
+        Dim cmd As New System.Data.OleDb.OleDbCommand("INSERT INTO 物件Ｍ([Index], 物件名) SELECT IFNULL(MAX([Index]), 0) + 1, ? FROM 物件Ｍ", ocnManagePlan)
+        cmd.Parameters.Add(New System.Data.OleDb.OleDbParameter("物件名", System.Data.OleDb.OleDbType.VarWChar, 50, "物件名"))
+        cmd.Parameters(0).Value = name
+        ocnManagePlan.Open()
+        cmd.ExecuteNonQuery()
+        ocnManagePlan.Close()
+        LoadBukken()
+        GridBukken.CurrentCell = GridBukken.Rows(GridBukken.Rows.Count - 1).Cells(0)
+    End Sub
+
+    '選択物件の削除
+    Private Sub ButtonDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonDelete.Click
+        If GridBukken.CurrentRow Is Nothing Then Exit Sub
+        Using frm As New DeleteDB
+            frm.ShowDialog(Me)
+        End Using
+        If DeleteFlag = 1 Then
+            Dim cmd As New System.Data.OleDb.OleDbCommand("DELETE FROM 物件Ｍ WHERE [Index] = ?", ocnManagePlan)
+            cmd.Parameters.Add(New System.Data.OleDb.OleDbParameter("Index", System.Data.OleDb.OleDbType.Integer, 0, "Index"))
+            cmd.Parameters(0).Value = SelectIndex
+            ocnManagePlan.Open()
+            cmd.ExecuteNonQuery()
+            ocnManagePlan.Close()
+            LoadBukken()
+        End If
     End Sub
 
     Private Sub MenuCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCompany.Click
-        Dim frm As New CompanyInfo
-        frm.ShowDialog(Me)
+        Using frm As New CompanyInfo
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub MenuPrinter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuPrinter.Click
-        Dim frm As New SetPrinter
-        frm.ShowDialog(Me)
+        Using frm As New SetPrinter
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub MenuBackup_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuBackup.Click
-        Dim frm As New Backup
-        frm.ShowDialog(Me)
+        Using frm As New Backup
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub MenuLisence_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuLisence.Click
-        Dim frm As New SetLisence
-        frm.ShowDialog(Me)
+        Using frm As New SetLisence
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub MenuVersion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuVersion.Click
-        Dim frm As New HelpVersion
-        frm.ShowDialog(Me)
+        Using frm As New HelpVersion
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 End Class

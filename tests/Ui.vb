@@ -17,10 +17,37 @@ Public Module Ui
     ''' <summary>The main window as the start shows it, its Load done.</summary>
     Public Function StartMain() As FileManage
         NewWorkFolder()
+        Return OpenMain()
+    End Function
+
+    ''' <summary>The main window started again in the current folder.</summary>
+    Public Function OpenMain() As FileManage
         Dim main As New FileManage
         main.Show()
         Application.DoEvents()
         Return main
+    End Function
+
+    ''' <summary>Runs statements on the working folder's database.</summary>
+    Public Sub Sql(ByVal ParamArray statements() As String)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine("data", "ManagePlan.mdb"))
+            connection.Open()
+            For Each statement As String In statements
+                Using command As New Mono.Data.Sqlite.SqliteCommand(statement, connection)
+                    command.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>The first value a query on the working folder's database gives.</summary>
+    Public Function Scalar(ByVal query As String) As Object
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine("data", "ManagePlan.mdb"))
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(query, connection)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
     End Function
 
     Public Class Stage
@@ -47,6 +74,19 @@ Public Module Ui
             If field.FieldType Is GetType(String) AndAlso field.Name.ToLower().Contains("text") Then Return CStr(field.GetValue(box))
         Next
         Return box.Text
+    End Function
+
+    ''' <summary>A step typing an answer into the next input box and pressing OK.</summary>
+    Public Function Type(ByVal answer As String) As Stage
+        Return New Stage With {.Match = Function(f) f.GetType().Namespace <> GetType(FileManage).Namespace AndAlso f.GetType().Name <> "MessageBoxForm",
+                               .Act = Sub(f)
+                                          For Each c As Control In f.Controls
+                                              If TypeOf c Is TextBox Then c.Text = answer
+                                          Next
+                                          For Each c As Control In f.Controls
+                                              If TypeOf c Is Button AndAlso c.Text = "OK" Then CType(c, Button).PerformClick()
+                                          Next
+                                      End Sub}
     End Function
 
     ''' <summary>Runs open (which shows a dialog modally) while the steps act in turn on the forms it shows.</summary>
