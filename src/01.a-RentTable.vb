@@ -2,8 +2,8 @@ Partial Public Class RentPlan
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Rate for this row is the monthly payment divided by the balance, for example 50,000 /
-    ''' 1,000,000 = 0.05. An empty input counts as zero.
+    ''' Rent per m² of this row in 円: the rent (千円) × 1000 divided by the floor area, for
+    ''' example 100 / 50 m² = 2,000. An empty input counts as zero.
     ''' </summary>
     Private Sub Calc134()
         Dim MorT_zandaka As Double
@@ -26,7 +26,7 @@ Partial Public Class RentPlan
         If MorT_zandaka = 0 Then
             Number134.Value = 0
         Else
-            Number134.Value = Konpartment_MorT / MorT_zandaka
+            Number134.Value = Konpartment_MorT * 1000 / MorT_zandaka
         End If
 
         ' A zero result is shown as a blank field rather than "0". The same rule applies to every
@@ -91,7 +91,7 @@ Partial Public Class RentPlan
         End If
     End Sub
     ''' <summary>
-    ''' Same rate, yearly and multi-year steps as row 13x, applied to the inputs Number143 and
+    ''' Same per-m² rent, yearly and multi-year steps as row 13x, applied to the inputs Number143 and
     ''' Number145.
     ''' </summary>
     Private Sub Calc144()
@@ -114,7 +114,7 @@ Partial Public Class RentPlan
         If MorT_zandaka = 0 Then
             Number144.Value = 0
         Else
-            Number144.Value = Konpartment_MorT / MorT_zandaka
+            Number144.Value = Konpartment_MorT * 1000 / MorT_zandaka
         End If
 
         If Number144.Value = 0 Then

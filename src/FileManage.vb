@@ -3,6 +3,8 @@ Public Class FileManage
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuPlan As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuRentPlan As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSetting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCompany As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPrinter As System.Windows.Forms.MenuItem
@@ -24,6 +26,8 @@ Public Class FileManage
     Public Sub New()
         MyBase.New()
         MainMenu1 = New System.Windows.Forms.MainMenu
+        MenuRentPlan = New System.Windows.Forms.MenuItem("1. 家賃等計画表")
+        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan})
         MenuCompany = New System.Windows.Forms.MenuItem("自社情報")
         MenuPrinter = New System.Windows.Forms.MenuItem("プリンタ設定")
         MenuBackup = New System.Windows.Forms.MenuItem("バックアップ")
@@ -31,7 +35,7 @@ Public Class FileManage
         MenuLisence = New System.Windows.Forms.MenuItem("ライセンス登録")
         MenuVersion = New System.Windows.Forms.MenuItem("バージョン情報")
         MenuHelp = New System.Windows.Forms.MenuItem("ヘルプ(&H)", New System.Windows.Forms.MenuItem() {MenuLisence, MenuVersion})
-        MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {MenuSetting, MenuHelp})
+        MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {MenuPlan, MenuSetting, MenuHelp})
         Me.Menu = MainMenu1
         ButtonNew = New System.Windows.Forms.Button
         ButtonNew.Text = "新規"
@@ -129,6 +133,17 @@ Public Class FileManage
             ocnManagePlan.Close()
             LoadBukken()
         End If
+    End Sub
+
+    '選択物件の計画書の画面を開く
+    Private Sub ShowPlan(ByVal frm As Form)
+        Using frm
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub MenuRentPlan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuRentPlan.Click
+        If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New RentPlan)
     End Sub
 
     Private Sub MenuCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCompany.Click

@@ -661,7 +661,7 @@ Partial Class RentPlan
         If tempd2 = 0 Then
             Number124.Value = 0
         Else
-            Number124.Value = tempd1 / tempd2
+            Number124.Value = tempd1 * 1000 / tempd2
 
         End If
 

@@ -185,6 +185,8 @@ Partial Public Class RentPlan
         odaManagePlan1.Dispose()
         odaManagePlan2.Dispose()
         odaManagePlan9.Dispose()
+        ' Mono raises Closed inside Close, so the flag is set first to end QuitSub there.
+        QuitFlag = True
         Me.Close()
     End Sub
 
@@ -704,33 +706,31 @@ Partial Public Class RentPlan
 
         Select Case index
             Case 103 '支出回数
-                ' Number103 updates Keisu02 and SetupTable1.data2 here, while Init loads Number103
-                ' into Keisu03. Changing one of these without the other makes the two paths
-                ' disagree.
-                Keisu02 = CInt(Number103.Value)
-                SetupTable1.data2 = Keisu02 '当月レコード値更新
+                Keisu03 = CInt(Number103.Value)
+                SetupTable1.data3 = Keisu03 '当月レコード値更新
                 Call Calc117() '再計算
                 Call Calc127() '再計算
                 Call Calc137() '再計算
                 Call Calc147() '再計算
                 Call Calc157() '再計算
             Case 104 '表示単位
-                Keisu03 = CInt(Number104.Value)
-                SetupTable1.data3 = Keisu03 '当月レコード値更新
+                Keisu04 = CInt(Number104.Value)
+                SetupTable1.data4 = Keisu04 '当月レコード値更新
                 Call Calc118() '再計算
                 Call Calc128() '再計算
                 Call Calc138() '再計算
                 Call Calc148() '再計算
                 Call Calc158() '再計算
             Case 203 '表示単位
-                Keisu04 = CInt(Number203.Value)
-                SetupTable1.data4 = Keisu04 '当月レコード値更新
+                Keisu05 = CInt(Number203.Value)
+                SetupTable1.data5 = Keisu05 '当月レコード値更新
                 Call Calc216()
                 Call Calc226()
                 Call Calc236()
             Case 113
                 Call Calc114()
             Case 115
+                Call Calc114()
                 Call Calc116()
                 Call Calc117()
                 Call Calc118()
@@ -741,6 +741,7 @@ Partial Public Class RentPlan
             Case 123
                 Call Calc124()
             Case 125
+                Call Calc124()
                 Call Calc126()
                 Call Calc127()
                 Call Calc128()
@@ -751,6 +752,7 @@ Partial Public Class RentPlan
             Case 133
                 Call Calc134()
             Case 135
+                Call Calc134()
                 Call Calc136()
                 Call Calc137()
                 Call Calc138()
@@ -761,6 +763,7 @@ Partial Public Class RentPlan
             Case 143
                 Call Calc144()
             Case 145
+                Call Calc144()
                 Call Calc146()
                 Call Calc147()
                 Call Calc148()

@@ -50,6 +50,23 @@ Public Module Ui
         End Using
     End Function
 
+    ''' <summary>Types a value into an input and leaves it for the next one, as a user does.</summary>
+    Public Sub Key(ByVal box As Control, ByVal text As String)
+        box.Focus()
+        box.Text = text
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    ''' <summary>The main window on a database holding one property (Index 1, ビル1), selected.</summary>
+    Public Function MainWithProperty() As FileManage
+        StartMain().Close()
+        Sql("INSERT INTO 物件Ｍ([Index], 物件名) VALUES (1, 'ビル1')")
+        Return OpenMain()
+    End Function
+
+    ' Message boxes answered; a box shown modally after the answer was given gets it again.
+    Private ReadOnly answered As New Dictionary(Of Form, DialogResult)
+
     Public Class Stage
         Public Match As Func(Of Form, Boolean)
         Public Act As Action(Of Form)
@@ -65,6 +82,7 @@ Public Module Ui
         Return New Stage With {.Match = Function(f) f.GetType().Name = "MessageBoxForm",
                                .Act = Sub(f)
                                           If texts IsNot Nothing Then texts.Add(MessageText(f))
+                                          answered(f) = answer
                                           f.DialogResult = answer
                                       End Sub}
     End Function
@@ -97,13 +115,15 @@ Public Module Ui
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                If nextStep >= steps.Length Then timer.Stop() : Return
-                If (DateTime.Now - started).TotalSeconds > 30 Then
-                    timer.Stop()
+                If failure Is Nothing AndAlso (DateTime.Now - started).TotalSeconds > 30 Then
                     failure = New TimeoutException("step " & nextStep & " found no form")
-                    CloseDialogs()
-                    Return
                 End If
+                If failure IsNot Nothing Then CloseDialogs() : Return
+                For Each box As Form In New List(Of Form)(answered.Keys)
+                    If box.Visible Then box.DialogResult = answered(box) Else answered.Remove(box)
+                Next
+                If nextStep >= steps.Length Then Return
+                If Environment.GetEnvironmentVariable("UI_TRACE") <> "" Then Console.Error.WriteLine(DateTime.Now.ToString("ss.fff") & " step " & nextStep & ": " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Visible & "/" & MessageText(x))))
                 Dim forms As New List(Of Form)
                 For Each f As Form In Application.OpenForms
                     If f.Visible Then forms.Insert(0, f)
@@ -121,8 +141,6 @@ Public Module Ui
                                     s.Act(target)
                                 Catch ex As Exception
                                     If failure Is Nothing Then failure = ex
-                                    timer.Stop()
-                                    CloseDialogs()
                                 End Try
                             End Sub))
                         Exit For
@@ -142,8 +160,8 @@ Public Module Ui
         For Each f As Form In Application.OpenForms
             If f.Modal Then forms.Add(f)
         Next
-        For i As Integer = forms.Count - 1 To 0 Step -1
-            forms(i).DialogResult = DialogResult.Cancel
-        Next
+        If forms.Count = 0 Then Return
+        Dim top As Form = forms(forms.Count - 1)
+        top.BeginInvoke(New MethodInvoker(Sub() top.DialogResult = DialogResult.Cancel))
     End Sub
 End Module

@@ -77,16 +77,16 @@ Namespace Global.GrapeCity.Win.Input
         End Function
     End Class
 
-    ''' <summary>Number pattern with the texts put before and after positive and negative values.</summary>
+    ''' <summary>Number pattern with the texts put before and after positive and negative values ("\\" is the yen sign).</summary>
     Public Class NumberFormat
         Public ReadOnly Pattern, PositivePrefix, PositiveSuffix, NegativePrefix, NegativeSuffix As String
 
         Public Sub New(ByVal pattern As String, ByVal positivePrefix As String, ByVal positiveSuffix As String,
                        ByVal negativePrefix As String, ByVal negativeSuffix As String, ByVal zero As String, ByVal null As String)
             Me.Pattern = pattern
-            Me.PositivePrefix = positivePrefix.Replace("\\", "\")
+            Me.PositivePrefix = positivePrefix.Replace("\\", "¥")
             Me.PositiveSuffix = positiveSuffix
-            Me.NegativePrefix = negativePrefix.Replace("\\", "\")
+            Me.NegativePrefix = negativePrefix.Replace("\\", "¥")
             Me.NegativeSuffix = negativeSuffix
         End Sub
 
@@ -140,6 +140,27 @@ Namespace Global.GrapeCity.Win.Input
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
 
+        ''' <summary>
+        ''' Writes a changed value to the row the property is bound to at once, as the data binding
+        ''' of the original controls does (Mono's Binding does not write values set in code).
+        ''' An empty value is DBNull in the row; a value equal to the row's is not written again.
+        ''' </summary>
+        Protected Sub WriteToSource(ByVal propertyName As String, ByVal value As Object)
+            If value Is Nothing OrElse (TypeOf value Is String AndAlso CStr(value) = "") Then value = DBNull.Value
+            For Each b As Binding In DataBindings
+                If b.PropertyName <> propertyName OrElse b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count = 0 Then Continue For
+                Dim row As Data.DataRowView = TryCast(b.BindingManagerBase.Current, Data.DataRowView)
+                If row Is Nothing Then Continue For
+                Dim field As String = b.BindingMemberInfo.BindingField
+                Dim stored As Object = row(field)
+                If TypeOf stored Is String AndAlso CStr(stored) = "" Then stored = DBNull.Value
+                If IsDBNull(stored) AndAlso IsDBNull(value) Then Continue For
+                If Not IsDBNull(stored) AndAlso Not IsDBNull(value) AndAlso stored.ToString() = value.ToString() Then Continue For
+                If Not IsDBNull(stored) AndAlso Not IsDBNull(value) AndAlso Not TypeOf stored Is String AndAlso Convert.ToDouble(stored) = Convert.ToDouble(value) Then Continue For
+                row.Row(field) = value
+            Next
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
@@ -147,11 +168,11 @@ Namespace Global.GrapeCity.Win.Input
         End Sub
     End Class
 
-    ''' <summary>Numeric input: Value is a Decimal, or DBNull when the field is empty; ValueChanged follows each change.</summary>
+    ''' <summary>Numeric input: Value is a Decimal, or Nothing when the field is empty; ValueChanged follows each change.</summary>
     Public Class Number
         Inherits InputBox
 
-        Private currentValue As Object = DBNull.Value
+        Private currentValue As Object
         Private showing As Boolean
 
         Public Property Format As NumberFormat
@@ -172,7 +193,7 @@ Namespace Global.GrapeCity.Win.Input
             Set(ByVal newValue As Object)
                 Dim oldValue As Object = currentValue
                 If newValue Is Nothing OrElse IsDBNull(newValue) OrElse (TypeOf newValue Is String AndAlso CStr(newValue).Trim() = "") Then
-                    currentValue = DBNull.Value
+                    currentValue = Nothing
                 Else
                     currentValue = Convert.ToDecimal(newValue)
                 End If
@@ -195,6 +216,7 @@ Namespace Global.GrapeCity.Win.Input
         End Property
 
         Protected Overridable Sub OnValueChanged(ByVal e As EventArgs)
+            WriteToSource("Value", currentValue)
             RaiseEvent ValueChanged(Me, e)
         End Sub
 
@@ -207,13 +229,13 @@ Namespace Global.GrapeCity.Win.Input
             If Decimal.TryParse(kept.ToString(), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, d) Then
                 Return Math.Min(Math.Max(d, MinValue), MaxValue)
             End If
-            Return DBNull.Value
+            Return Nothing
         End Function
 
         Private Sub ShowValue()
             Dim fmt As NumberFormat = If(Focused, Format, DisplayFormat)
             showing = True
-            If IsDBNull(currentValue) Then
+            If currentValue Is Nothing Then
                 MyBase.Text = ""
             ElseIf fmt Is Nothing Then
                 MyBase.Text = CDec(currentValue).ToString()
@@ -248,6 +270,7 @@ Namespace Global.GrapeCity.Win.Input
         Public Property Format As String
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+            WriteToSource("Text", Text)
             MyBase.OnTextChanged(e)
             If ExitOnLastChar AndAlso Focused AndAlso TextLength >= MaxLength Then
                 FindForm()?.SelectNextControl(Me, True, True, True, True)
