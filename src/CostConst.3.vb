@@ -121,6 +121,8 @@ Partial Public Class CostConst
         ' After this the adapter and view cannot be used to save. QuitSub must run its save step
         ' before these lines.
         odaManagePlan3.Dispose()
+        ' Mono raises Closed inside Close, so the flag is set first to end QuitSub there.
+        QuitFlag = True
         Me.Close()
     End Sub
 

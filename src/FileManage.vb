@@ -5,6 +5,7 @@ Public Class FileManage
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuPlan As System.Windows.Forms.MenuItem
     Friend WithEvents MenuRentPlan As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuCostConst As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSetting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCompany As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPrinter As System.Windows.Forms.MenuItem
@@ -27,7 +28,8 @@ Public Class FileManage
         MyBase.New()
         MainMenu1 = New System.Windows.Forms.MainMenu
         MenuRentPlan = New System.Windows.Forms.MenuItem("1. 家賃等計画表")
-        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan})
+        MenuCostConst = New System.Windows.Forms.MenuItem("2. 概算工事費")
+        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst})
         MenuCompany = New System.Windows.Forms.MenuItem("自社情報")
         MenuPrinter = New System.Windows.Forms.MenuItem("プリンタ設定")
         MenuBackup = New System.Windows.Forms.MenuItem("バックアップ")
@@ -144,6 +146,10 @@ Public Class FileManage
 
     Private Sub MenuRentPlan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuRentPlan.Click
         If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New RentPlan)
+    End Sub
+
+    Private Sub MenuCostConst_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCostConst.Click
+        If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New CostConst)
     End Sub
 
     Private Sub MenuCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCompany.Click
