@@ -7,6 +7,7 @@ Public Class FileManage
     Friend WithEvents MenuRentPlan As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCostConst As System.Windows.Forms.MenuItem
     Friend WithEvents MenuLoanReturn As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuTaxCalc As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSetting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCompany As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPrinter As System.Windows.Forms.MenuItem
@@ -31,7 +32,8 @@ Public Class FileManage
         MenuRentPlan = New System.Windows.Forms.MenuItem("1. 家賃等計画表")
         MenuCostConst = New System.Windows.Forms.MenuItem("2. 概算工事費")
         MenuLoanReturn = New System.Windows.Forms.MenuItem("4. 割賦償還金計算表")
-        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst, MenuLoanReturn})
+        MenuTaxCalc = New System.Windows.Forms.MenuItem("5. 公租公課計算表")
+        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst, MenuLoanReturn, MenuTaxCalc})
         MenuCompany = New System.Windows.Forms.MenuItem("自社情報")
         MenuPrinter = New System.Windows.Forms.MenuItem("プリンタ設定")
         MenuBackup = New System.Windows.Forms.MenuItem("バックアップ")
@@ -156,6 +158,10 @@ Public Class FileManage
 
     Private Sub MenuLoanReturn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuLoanReturn.Click
         If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New LoanReturn)
+    End Sub
+
+    Private Sub MenuTaxCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuTaxCalc.Click
+        If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New TaxCalc)
     End Sub
 
     Private Sub MenuCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCompany.Click
