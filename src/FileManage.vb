@@ -8,6 +8,7 @@ Public Class FileManage
     Friend WithEvents MenuCostConst As System.Windows.Forms.MenuItem
     Friend WithEvents MenuLoanReturn As System.Windows.Forms.MenuItem
     Friend WithEvents MenuTaxCalc As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuManageCalc As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSetting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCompany As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPrinter As System.Windows.Forms.MenuItem
@@ -33,7 +34,8 @@ Public Class FileManage
         MenuCostConst = New System.Windows.Forms.MenuItem("2. 概算工事費")
         MenuLoanReturn = New System.Windows.Forms.MenuItem("4. 割賦償還金計算表")
         MenuTaxCalc = New System.Windows.Forms.MenuItem("5. 公租公課計算表")
-        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst, MenuLoanReturn, MenuTaxCalc})
+        MenuManageCalc = New System.Windows.Forms.MenuItem("7. 管理費計算")
+        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst, MenuLoanReturn, MenuTaxCalc, MenuManageCalc})
         MenuCompany = New System.Windows.Forms.MenuItem("自社情報")
         MenuPrinter = New System.Windows.Forms.MenuItem("プリンタ設定")
         MenuBackup = New System.Windows.Forms.MenuItem("バックアップ")
@@ -162,6 +164,10 @@ Public Class FileManage
 
     Private Sub MenuTaxCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuTaxCalc.Click
         If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New TaxCalc)
+    End Sub
+
+    Private Sub MenuManageCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuManageCalc.Click
+        If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New ManageCalc)
     End Sub
 
     Private Sub MenuCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCompany.Click
