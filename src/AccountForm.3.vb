@@ -131,6 +131,8 @@ Partial Public Class AccountForm
             .Dispose()
         End With
 
+        ' Mono raises Closed inside Close, so the flag is set first to end QuitSub there.
+        QuitFlag = True
         Close()
     End Sub
 

@@ -9,6 +9,7 @@ Public Class FileManage
     Friend WithEvents MenuLoanReturn As System.Windows.Forms.MenuItem
     Friend WithEvents MenuTaxCalc As System.Windows.Forms.MenuItem
     Friend WithEvents MenuManageCalc As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuAccountForm As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSetting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCompany As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPrinter As System.Windows.Forms.MenuItem
@@ -35,7 +36,8 @@ Public Class FileManage
         MenuLoanReturn = New System.Windows.Forms.MenuItem("4. 割賦償還金計算表")
         MenuTaxCalc = New System.Windows.Forms.MenuItem("5. 公租公課計算表")
         MenuManageCalc = New System.Windows.Forms.MenuItem("7. 管理費計算")
-        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst, MenuLoanReturn, MenuTaxCalc, MenuManageCalc})
+        MenuAccountForm = New System.Windows.Forms.MenuItem("8. 収支試算表")
+        MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst, MenuLoanReturn, MenuTaxCalc, MenuManageCalc, MenuAccountForm})
         MenuCompany = New System.Windows.Forms.MenuItem("自社情報")
         MenuPrinter = New System.Windows.Forms.MenuItem("プリンタ設定")
         MenuBackup = New System.Windows.Forms.MenuItem("バックアップ")
@@ -168,6 +170,10 @@ Public Class FileManage
 
     Private Sub MenuManageCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuManageCalc.Click
         If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New ManageCalc)
+    End Sub
+
+    Private Sub MenuAccountForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuAccountForm.Click
+        If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New AccountForm)
     End Sub
 
     Private Sub MenuCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCompany.Click
