@@ -10,6 +10,9 @@ Public Class FileManage
     Friend WithEvents MenuTaxCalc As System.Windows.Forms.MenuItem
     Friend WithEvents MenuManageCalc As System.Windows.Forms.MenuItem
     Friend WithEvents MenuAccountForm As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuPrint As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuPreview As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuPrintOut As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSetting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCompany As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPrinter As System.Windows.Forms.MenuItem
@@ -38,6 +41,9 @@ Public Class FileManage
         MenuManageCalc = New System.Windows.Forms.MenuItem("7. 管理費計算")
         MenuAccountForm = New System.Windows.Forms.MenuItem("8. 収支試算表")
         MenuPlan = New System.Windows.Forms.MenuItem("計画書(&K)", New System.Windows.Forms.MenuItem() {MenuRentPlan, MenuCostConst, MenuLoanReturn, MenuTaxCalc, MenuManageCalc, MenuAccountForm})
+        MenuPreview = New System.Windows.Forms.MenuItem("印刷プレビュー")
+        MenuPrintOut = New System.Windows.Forms.MenuItem("印刷")
+        MenuPrint = New System.Windows.Forms.MenuItem("印刷(&P)", New System.Windows.Forms.MenuItem() {MenuPreview, MenuPrintOut})
         MenuCompany = New System.Windows.Forms.MenuItem("自社情報")
         MenuPrinter = New System.Windows.Forms.MenuItem("プリンタ設定")
         MenuBackup = New System.Windows.Forms.MenuItem("バックアップ")
@@ -45,7 +51,7 @@ Public Class FileManage
         MenuLisence = New System.Windows.Forms.MenuItem("ライセンス登録")
         MenuVersion = New System.Windows.Forms.MenuItem("バージョン情報")
         MenuHelp = New System.Windows.Forms.MenuItem("ヘルプ(&H)", New System.Windows.Forms.MenuItem() {MenuLisence, MenuVersion})
-        MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {MenuPlan, MenuSetting, MenuHelp})
+        MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {MenuPlan, MenuPrint, MenuSetting, MenuHelp})
         Me.Menu = MainMenu1
         ButtonNew = New System.Windows.Forms.Button
         ButtonNew.Text = "新規"
@@ -174,6 +180,28 @@ Public Class FileManage
 
     Private Sub MenuAccountForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuAccountForm.Click
         If GridBukken.CurrentRow IsNot Nothing Then ShowPlan(New AccountForm)
+    End Sub
+
+    '全ての節と年次のページを、0...プレビュー、1...印刷
+    Private Sub ShowPrint(ByVal flag As Integer)
+        Dim i As Integer
+        For i = 0 To UBound(PrintSW)
+            PrintSW(i) = 1
+        Next
+        PrintFlag = flag
+        Try
+            ShowPlan(New PrintForm)
+        Catch ex As ObjectDisposedException
+            '印刷し終えたとき、プリンターがないときは、画面は読込みの中で自身を破棄する
+        End Try
+    End Sub
+
+    Private Sub MenuPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuPreview.Click
+        If GridBukken.CurrentRow IsNot Nothing Then ShowPrint(0)
+    End Sub
+
+    Private Sub MenuPrintOut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuPrintOut.Click
+        If GridBukken.CurrentRow IsNot Nothing Then ShowPrint(1)
     End Sub
 
     Private Sub MenuCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuCompany.Click

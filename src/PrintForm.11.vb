@@ -20,10 +20,10 @@ Partial Public Class PrintForm
     ''' Rows 0 to 7 of income are items and row 8 is their total. Rows 0 to 5 of expense are items
     ''' and row 6 is their total. The second index is the year, counted from 0.
     ''' </summary>
-    Dim income(,) As Double
-    Dim expense(,) As Double
-    Dim InExp() As Double
-    Dim fund() As Double
+    Dim income(9, 50) As Double
+    Dim expense(7, 50) As Double
+    Dim InExp(50) As Double
+    Dim fund(50) As Double
 
     Private Sub PrintData8(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 

@@ -112,6 +112,7 @@ Partial Public Class PrintForm
             MsgBox("プリンターが選択されていません。元の画面に戻ってプリンターの選択を行って下さい。", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "")
             QuitSub()
             QuitFlag = True
+            Exit Sub
         End If
         ' Layouts are written for A4, and larger sheets scale by the paper ratio. A3 is √2 × A4
         ' (420 / 297 ≈ 1.414) and B4 gives 364 / 297 ≈ 1.226. Fonts grow by about the same factor,
