@@ -17,6 +17,7 @@ Public Class FileManage
     Friend WithEvents MenuCompany As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPrinter As System.Windows.Forms.MenuItem
     Friend WithEvents MenuBackup As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuSetTax As System.Windows.Forms.MenuItem
     Friend WithEvents MenuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents MenuLisence As System.Windows.Forms.MenuItem
     Friend WithEvents MenuVersion As System.Windows.Forms.MenuItem
@@ -47,7 +48,8 @@ Public Class FileManage
         MenuCompany = New System.Windows.Forms.MenuItem("自社情報")
         MenuPrinter = New System.Windows.Forms.MenuItem("プリンタ設定")
         MenuBackup = New System.Windows.Forms.MenuItem("バックアップ")
-        MenuSetting = New System.Windows.Forms.MenuItem("設定(&S)", New System.Windows.Forms.MenuItem() {MenuCompany, MenuPrinter, MenuBackup})
+        MenuSetTax = New System.Windows.Forms.MenuItem("消費税設定")
+        MenuSetting = New System.Windows.Forms.MenuItem("設定(&S)", New System.Windows.Forms.MenuItem() {MenuCompany, MenuPrinter, MenuSetTax, MenuBackup})
         MenuLisence = New System.Windows.Forms.MenuItem("ライセンス登録")
         MenuVersion = New System.Windows.Forms.MenuItem("バージョン情報")
         MenuHelp = New System.Windows.Forms.MenuItem("ヘルプ(&H)", New System.Windows.Forms.MenuItem() {MenuLisence, MenuVersion})
@@ -212,6 +214,12 @@ Public Class FileManage
 
     Private Sub MenuPrinter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuPrinter.Click
         Using frm As New SetPrinter
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub MenuSetTax_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuSetTax.Click
+        Using frm As New SetTax
             frm.ShowDialog(Me)
         End Using
     End Sub

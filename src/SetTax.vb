@@ -93,7 +93,7 @@ Partial Public Class SetTax
     ''' <summary>
     ''' Number100 holds the number of plan years, separate from the per-year rate inputs.
     ''' </summary>
-    Private Sub Number100_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Number100_ValueChanged(sender As System.Object, e As System.EventArgs) Handles Number100.ValueChanged
 
         ' wCalc_Year is updated on every change, so CheckChange always sees the count currently on
         ' screen.

@@ -141,3 +141,49 @@ Public Class SettingsTests
         End Try
     End Sub
 End Class
+
+' 消費税設定 (SetTax), opened from the main window.
+Public Class SetTaxTests
+
+    <Fact>
+    Public Sub ConfirmSavesTheYearsAndRatesAndFewerYearsLockTheLaterInputs()
+        Dim main As FileManage = StartMain()
+        Try
+            Dim usable As String = Nothing
+            Run(Sub() main.MenuSetTax.PerformClick(),
+                OnForm(Of SetTax)(Sub(f)
+                                      Key(f.Number100, "20")
+                                      Key(f.Number3, "8")
+                                      usable = f.Number20.Enabled & "," & f.Number21.Enabled & "," & f.Number50.Enabled
+                                      f.Button2.PerformClick()
+                                  End Sub))
+            Assert.Equal("True,False,False", usable)
+            Calc_Year = 0
+            VAT(2) = 0
+            SysLoad()
+            Assert.Equal(20, Calc_Year)
+            Assert.Equal(8.0!, VAT(2))
+        Finally
+            main.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CancelKeepsTheOldValues()
+        Dim main As FileManage = StartMain()
+        Try
+            Run(Sub() main.MenuSetTax.PerformClick(),
+                OnForm(Of SetTax)(Sub(f)
+                                      Key(f.Number100, "10")
+                                      Key(f.Number1, "5")
+                                      f.Button1.PerformClick()
+                                  End Sub))
+            Assert.Equal(KEIKANISSU, Calc_Year)
+            SysLoad()
+            Assert.Equal(KEIKANISSU, Calc_Year)
+            Assert.Equal(0.0!, VAT(0))
+        Finally
+            main.Close()
+        End Try
+    End Sub
+End Class

@@ -123,7 +123,6 @@ Public Module Ui
                     If box.Visible Then box.DialogResult = answered(box) Else answered.Remove(box)
                 Next
                 If nextStep >= steps.Length Then Return
-                If Environment.GetEnvironmentVariable("UI_TRACE") <> "" Then Console.Error.WriteLine(DateTime.Now.ToString("ss.fff") & " step " & nextStep & ": " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Visible & "/" & MessageText(x))))
                 Dim forms As New List(Of Form)
                 For Each f As Form In Application.OpenForms
                     If f.Visible Then forms.Insert(0, f)
