@@ -91,12 +91,16 @@ Public Class FileManage
         'データベースがなければスキーマから空のデータベースを作る
         If Not System.IO.File.Exists(System.IO.Path.Combine("data", "ManagePlan.mdb")) Then
             Dim schema As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(FileManage).Assembly.Location), "ManagePlan.sql")
-            ocnManagePlan.Open()
-            Dim cmd As New System.Data.OleDb.OleDbCommand(System.IO.File.ReadAllText(schema), ocnManagePlan)
-            cmd.ExecuteNonQuery()
-            ocnManagePlan.Close()
+            ExecuteCommand(New System.Data.OleDb.OleDbCommand(System.IO.File.ReadAllText(schema), ocnManagePlan))
         End If
         LoadBukken()
+    End Sub
+
+    'データベースへの書き込み
+    Private Sub ExecuteCommand(ByVal cmd As System.Data.OleDb.OleDbCommand)
+        ocnManagePlan.Open()
+        cmd.ExecuteNonQuery()
+        ocnManagePlan.Close()
     End Sub
 
     '物件一覧の読み込み
@@ -129,9 +133,7 @@ Public Class FileManage
         Dim cmd As New System.Data.OleDb.OleDbCommand("INSERT INTO 物件Ｍ([Index], 物件名) SELECT IFNULL(MAX([Index]), 0) + 1, ? FROM 物件Ｍ", ocnManagePlan)
         cmd.Parameters.Add(New System.Data.OleDb.OleDbParameter("物件名", System.Data.OleDb.OleDbType.VarWChar, 50, "物件名"))
         cmd.Parameters(0).Value = name
-        ocnManagePlan.Open()
-        cmd.ExecuteNonQuery()
-        ocnManagePlan.Close()
+        ExecuteCommand(cmd)
         LoadBukken()
         GridBukken.CurrentCell = GridBukken.Rows(GridBukken.Rows.Count - 1).Cells(0)
     End Sub
@@ -146,9 +148,7 @@ Public Class FileManage
             Dim cmd As New System.Data.OleDb.OleDbCommand("DELETE FROM 物件Ｍ WHERE [Index] = ?", ocnManagePlan)
             cmd.Parameters.Add(New System.Data.OleDb.OleDbParameter("Index", System.Data.OleDb.OleDbType.Integer, 0, "Index"))
             cmd.Parameters(0).Value = SelectIndex
-            ocnManagePlan.Open()
-            cmd.ExecuteNonQuery()
-            ocnManagePlan.Close()
+            ExecuteCommand(cmd)
             LoadBukken()
         End If
     End Sub

@@ -154,12 +154,15 @@ Namespace Global.GrapeCity.Win.Input
                 Dim field As String = b.BindingMemberInfo.BindingField
                 Dim stored As Object = row(field)
                 If TypeOf stored Is String AndAlso CStr(stored) = "" Then stored = DBNull.Value
-                If IsDBNull(stored) AndAlso IsDBNull(value) Then Continue For
-                If Not IsDBNull(stored) AndAlso Not IsDBNull(value) AndAlso stored.ToString() = value.ToString() Then Continue For
-                If Not IsDBNull(stored) AndAlso Not IsDBNull(value) AndAlso Not TypeOf stored Is String AndAlso Convert.ToDouble(stored) = Convert.ToDouble(value) Then Continue For
-                row.Row(field) = value
+                If Not SameValue(stored, value) Then row.Row(field) = value
             Next
         End Sub
+
+        Private Shared Function SameValue(ByVal stored As Object, ByVal value As Object) As Boolean
+            If IsDBNull(stored) OrElse IsDBNull(value) Then Return IsDBNull(stored) AndAlso IsDBNull(value)
+            If stored.ToString() = value.ToString() Then Return True
+            Return Not TypeOf stored Is String AndAlso Convert.ToDouble(stored) = Convert.ToDouble(value)
+        End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
