@@ -192,7 +192,9 @@ Public Class FileManage
         Next
         PrintFlag = flag
         Try
-            ShowPlan(New PrintForm)
+            '印刷の画面は戻るときに自身を破棄するので、モーダルにせずに開く
+            Dim frm As New PrintForm
+            frm.Show(Me)
         Catch ex As ObjectDisposedException
             '印刷し終えたとき、プリンターがないときは、画面は読込みの中で自身を破棄する
         End Try

@@ -210,6 +210,8 @@ Partial Public Class PrintForm
                 ' Printing restarts from the first section whatever page the preview is showing.
                 num = 0
                 PrintDialog1.Document = PrintDocument1
+                ' Mono's PrintPreviewControl leaves its preview controller on the document, so print through the standard one.
+                PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
                 PrintDocument1.Print()
             Case 3
                 If page > 0 Then

@@ -22,26 +22,39 @@ Public Class PrintFormTests
     End Function
 
     <Fact>
-    Public Sub PreviewHasACoverSectionsAndTenYearsAPageAndPages()
+    Public Sub PreviewPagesZoomsPrintsAndGivesBackTheMainWindow()
         Dim main As FileManage = MainWithFullPlan()
         Try
             Dim shown As New List(Of String)
-            Run(Sub() main.MenuPreview.PerformClick(),
-                OnForm(Of PrintForm)(Sub(f)
-                                         shown.Add(f.TextBox1.Text)
-                                         Dim click As Reflection.MethodInfo = GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                         click.Invoke(f.ToolBar1, New Object() {New ToolBarButtonClickEventArgs(f.ToolBar1.Buttons(4))})
-                                         click.Invoke(f.ToolBar1, New Object() {New ToolBarButtonClickEventArgs(f.ToolBar1.Buttons(4))})
-                                         click.Invoke(f.ToolBar1, New Object() {New ToolBarButtonClickEventArgs(f.ToolBar1.Buttons(3))})
-                                         shown.Add(f.TextBox1.Text)
-                                         f.MenuItem4.PerformClick()
-                                         shown.Add(CStr(f.MenuItem4.Checked))
-                                         f.Button1.PerformClick()
-                                     End Sub))
-            Assert.Equal(New String() {"1/10", "2/10", "True"}, shown.ToArray())
+            Dim pdf As String = PrintedPdf(
+                Sub() Run(Sub() main.MenuPreview.PerformClick(),
+                          OnForm(Of PrintForm)(Sub(f)
+                                                   shown.Add(f.TextBox1.Text)
+                                                   ClickTool(f, 4)
+                                                   ClickTool(f, 4)
+                                                   ClickTool(f, 3)
+                                                   shown.Add(f.TextBox1.Text)
+                                                   f.MenuItem2.PerformClick()
+                                                   ClickTool(f, 0)
+                                                   ClickTool(f, 4)
+                                                   shown.Add(f.TextBox1.Text)
+                                                   f.MenuItem4.PerformClick()
+                                                   f.Refresh()
+                                                   shown.Add(CStr(f.MenuItem4.Checked))
+                                                   f.Button1.PerformClick()
+                                               End Sub),
+                          Type("1")))  ' 印刷: OK in the print dialog
+            Assert.Equal(New String() {"1/10", "2/10", "3/10", "True"}, shown.ToArray())
+            Assert.Contains("テストビル", PdfPage(pdf, 1))
+            AssertMainUsable(main)
         Finally
             main.Close()
         End Try
+    End Sub
+
+    Private Sub ClickTool(ByVal f As PrintForm, ByVal index As Integer)
+        Dim click As Reflection.MethodInfo = GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        click.Invoke(f.ToolBar1, New Object() {New ToolBarButtonClickEventArgs(f.ToolBar1.Buttons(index))})
     End Sub
 
     <Fact>
@@ -49,22 +62,7 @@ Public Class PrintFormTests
         Dim main As FileManage = MainWithFullPlan()
         Try
             Assert.NotEqual("", CurrentPrinterName)
-            Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-            Dim before As New List(Of String)
-            If Directory.Exists(folder) Then before.AddRange(Directory.GetFiles(folder, "*.pdf"))
-            main.MenuPrintOut.PerformClick()
-            Dim pdf As String = Nothing
-            Dim waited As DateTime = DateTime.Now
-            Do While pdf Is Nothing AndAlso (DateTime.Now - waited).TotalSeconds < 60
-                Threading.Thread.Sleep(500)
-                If Directory.Exists(folder) Then
-                    For Each f As String In Directory.GetFiles(folder, "*.pdf")
-                        If Not before.Contains(f) AndAlso New FileInfo(f).Length > 0 Then pdf = f
-                    Next
-                End If
-            Loop
-            Assert.NotNull(pdf)
-            Threading.Thread.Sleep(1000)
+            Dim pdf As String = PrintedPdf(Sub() main.MenuPrintOut.PerformClick())
             Assert.Contains("テストビル", PdfPage(pdf, 1))
             Assert.Contains("12,000", PdfPage(pdf, 2))
             Assert.Contains("43,210", PdfPage(pdf, 3))
@@ -72,9 +70,37 @@ Public Class PrintFormTests
             Assert.Contains("35", PdfPage(pdf, 6))
             Assert.Contains("収支試算表", PdfPage(pdf, 8))
             Assert.Contains("13,200", PdfPage(pdf, 8))
+            AssertMainUsable(main)
         Finally
             main.Close()
         End Try
+    End Sub
+
+    ''' <summary>The new PDF that print makes in ~/PDF, the cups-pdf queue's folder.</summary>
+    Private Function PrintedPdf(ByVal print As Action) As String
+        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before As New List(Of String)
+        If Directory.Exists(folder) Then before.AddRange(Directory.GetFiles(folder, "*.pdf"))
+        print()
+        Dim pdf As String = Nothing
+        Dim waited As DateTime = DateTime.Now
+        Do While pdf Is Nothing AndAlso (DateTime.Now - waited).TotalSeconds < 60
+            Threading.Thread.Sleep(500)
+            If Directory.Exists(folder) Then
+                For Each f As String In Directory.GetFiles(folder, "*.pdf")
+                    If Not before.Contains(f) AndAlso New FileInfo(f).Length > 0 Then pdf = f
+                Next
+            End If
+        Loop
+        Assert.NotNull(pdf)
+        Threading.Thread.Sleep(1000)
+        Return pdf
+    End Function
+
+    ''' <summary>The main window is enabled again and another menu item still opens its screen.</summary>
+    Private Sub AssertMainUsable(ByVal main As FileManage)
+        Assert.True(main.Enabled)
+        Run(Sub() main.MenuVersion.PerformClick(), OnForm(Of HelpVersion)(Sub(f) f.Button1.PerformClick()))
     End Sub
 
     Private Function PdfPage(ByVal pdf As String, ByVal page As Integer) As String
@@ -96,7 +122,7 @@ Public Class PrintFormTests
             Dim messages As New List(Of String)
             Run(Sub() main.MenuPreview.PerformClick(), Reply(DialogResult.OK, messages))
             Assert.Contains("プリンターが選択されていません", messages(0))
-            Assert.True(main.Visible)
+            AssertMainUsable(main)
         Finally
             main.Close()
         End Try

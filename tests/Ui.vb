@@ -107,9 +107,10 @@ Public Module Ui
                                       End Sub}
     End Function
 
-    ''' <summary>Runs open (which shows a dialog modally) while the steps act in turn on the forms it shows.</summary>
+    ''' <summary>Runs open (which shows a screen) while the steps act in turn on the forms it shows.</summary>
     Public Sub Run(ByVal open As Action, ByVal ParamArray steps() As Stage)
         Dim nextStep As Integer = 0
+        Dim acted As Integer = 0
         Dim failure As Exception = Nothing
         Dim started As DateTime = DateTime.Now
         Dim timer As New Timer With {.Interval = 50}
@@ -141,6 +142,7 @@ Public Module Ui
                                 Catch ex As Exception
                                     If failure Is Nothing Then failure = ex
                                 End Try
+                                acted += 1
                             End Sub))
                         Exit For
                     End If
@@ -148,6 +150,11 @@ Public Module Ui
             End Sub
         timer.Start()
         open()
+        ' A screen that open shows without a modal loop (印刷プレビュー) is driven from here.
+        Do While acted < steps.Length AndAlso failure Is Nothing
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
         timer.Stop()
         timer.Dispose()
         If failure IsNot Nothing Then Throw New Exception("dialog step failed", failure)
