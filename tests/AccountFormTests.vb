@@ -19,7 +19,7 @@ Public Class AccountFormTests
     End Function
 
     <Fact>
-    Public Sub YearCellsBalanceAndFundFollowCalc()
+    Public Sub YearCellsBalanceAndFundFollowCalcBesideTheRowCaptions()
         Dim main As FileManage = MainWithPlan(20, True)
         Try
             Dim cells As New List(Of Object)
@@ -32,9 +32,11 @@ Public Class AccountFormTests
                                                                          New Integer() {2, 0}, New Integer() {2, 16}, New Integer() {2, 17}, New Integer() {10, 9}}
                                                cells.Add(f.Sheet1(cell(0), cell(1)).Value)
                                            Next
+                                           cells.Add(f.Sheet1.Rows(0).HeaderCell.Value)
+                                           cells.Add(f.Sheet1.Rows(17).HeaderCell.Value)
                                            f.Button1.PerformClick()
                                        End Sub))
-            Assert.Equal(New Object() {1200.0, 1600.0, 500.0, 100.0, 660.0, 940.0, 1490.0, 1320.0, 670.0, 2160.0, 400.0}, cells.ToArray())
+            Assert.Equal(New Object() {1200.0, 1600.0, 500.0, 100.0, 660.0, 940.0, 1490.0, 1320.0, 670.0, 2160.0, 400.0, "住宅家賃", "繰り越し資金残"}, cells.ToArray())
             Assert.Equal(30, columns)
         Finally
             main.Close()

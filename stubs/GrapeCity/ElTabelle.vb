@@ -12,9 +12,20 @@ Namespace Global.GrapeCity.Win.ElTabelle
         Never
     End Enum
 
-    ''' <summary>A sheet's saved layout (the forms load it from their resources).</summary>
-    <Serializable()>
+    ''' <summary>A sheet's saved layout (the forms load it from their resources): its row captions.</summary>
+    <Serializable(), TypeConverter(GetType(SheetDataConverter))>
     Public Class SheetData
+        Public RowCaptions() As String
+    End Class
+
+    ''' <summary>Reads a sheet's layout from its resource text, the row captions separated by commas.</summary>
+    Public Class SheetDataConverter
+        Inherits TypeConverter
+
+        Public Overrides Function ConvertFrom(ByVal context As ITypeDescriptorContext, ByVal culture As Globalization.CultureInfo, ByVal value As Object) As Object
+            If TypeOf value Is String Then Return New SheetData With {.RowCaptions = CStr(value).Split(","c)}
+            Return MyBase.ConvertFrom(context, culture, value)
+        End Function
     End Class
 
     Public Class WorkBook
@@ -81,7 +92,7 @@ Namespace Global.GrapeCity.Win.ElTabelle
         Inherits DataGridView
         Implements ISupportInitialize
 
-        Public Property Data As SheetData
+        Private layout As SheetData
         Public Property DisabledBackColor As System.Drawing.Color
 
         Public Sub New()
@@ -110,8 +121,34 @@ Namespace Global.GrapeCity.Win.ElTabelle
             End Get
             Set(ByVal value As Integer)
                 RowCount = value
+                ShowRowCaptions()
             End Set
         End Property
+
+        ''' <summary>The saved layout; its captions head the sheet's rows.</summary>
+        Public Property Data As SheetData
+            Get
+                Return layout
+            End Get
+            Set(ByVal value As SheetData)
+                layout = value
+                ShowRowCaptions()
+            End Set
+        End Property
+
+        Private Sub ShowRowCaptions()
+            If layout Is Nothing OrElse RowCount = 0 Then Return
+            For i As Integer = 0 To Math.Min(RowCount, layout.RowCaptions.Length) - 1
+                Rows(i).HeaderCell.Value = layout.RowCaptions(i)
+            Next
+            AutoResizeRowHeadersWidth(DataGridViewRowHeadersWidthSizeMode.AutoSizeToAllHeaders)
+        End Sub
+
+        ' The captions' width follows the sheet's font.
+        Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
+            MyBase.OnFontChanged(e)
+            ShowRowCaptions()
+        End Sub
 
         Public ReadOnly Property ColumnHeaders(ByVal column As Integer, ByVal row As Integer) As ColumnHeader
             Get
