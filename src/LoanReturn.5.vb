@@ -364,6 +364,8 @@ Partial Public Class LoanReturn
                 Year3 = Year1 - Year2
                 Number4.Value = Year3
                 Number21.Value = Year3
+                CalcSub1()
+                CalcSub2()
 
             Case 2 '既払分年数(総額)
 
@@ -407,6 +409,7 @@ Partial Public Class LoanReturn
                 End If
                 Number31.Value = Year4
                 SetupTable4.data5 = Year4
+                CalcSub3()
 
             Case 7 '金利（設備）
                 If IsDBNull(Number7.Value) Then

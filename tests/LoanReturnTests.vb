@@ -68,4 +68,27 @@ Public Class LoanReturnTests
             main.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ATermAloneRecalculatesTheRepaymentsThatYesSaves()
+        Dim main As FileManage = MainWithCosts()
+        Try
+            Sql("INSERT INTO TABLE6([Index], 返済年, 住宅金利1, 施設返済年, 施設金利) VALUES (1, 25, 2.5, 15, 2)")
+            Dim shown As New List(Of Double)
+            WithLoanReturn(main, Sub(f)
+                                     Key(f.Number1, "30")
+                                     Key(f.Number6, "20")
+                                     shown.Add(CDbl(f.Number17.Value))
+                                     shown.Add(CDbl(f.Number37.Value))
+                                 End Sub, DialogResult.Yes)
+            Dim house As Double = 16128 * 0.025 / 12 / (1 - (1 + 0.025 / 12) ^ (-360)) * 12
+            Dim equipment As Double = 2016 * 0.02 / 12 / (1 - (1 + 0.02 / 12) ^ (-240)) * 12
+            Assert.Equal(house, shown(0), 6)
+            Assert.Equal(equipment, shown(1), 6)
+            Assert.Equal(house, CDbl(Scalar("SELECT 住宅割賦金1 FROM TABLE9 WHERE [Index] = 1")), 6)
+            Assert.Equal(equipment, CDbl(Scalar("SELECT 施設割賦金 FROM TABLE9 WHERE [Index] = 1")), 6)
+        Finally
+            main.Close()
+        End Try
+    End Sub
 End Class
