@@ -363,7 +363,7 @@ Partial Public Class AccountForm
         Dim i As Integer
         Dim j As Integer
 
-        ' Clears year columns 0 to 49; InExp and fund are left as they are.
+        ' Clears year columns 0 to 49, and all of InExp and fund.
         For i = 0 To 8
             For j = 0 To 49
                 income(i, j) = 0
@@ -374,6 +374,8 @@ Partial Public Class AccountForm
                 expense(i, j) = 0
             Next j
         Next i
+        Array.Clear(InExp, 0, InExp.Length)
+        Array.Clear(fund, 0, fund.Length)
 
     End Sub
 #End Region
@@ -404,7 +406,7 @@ Partial Public Class AccountForm
         End If
 
         '駐車場関連
-        If wSetupTable8.data5 <> SetupTable8.data5 Then
+        If wSetupTable8.data6 <> SetupTable8.data6 Then
             CheckChange = False
         End If
 
