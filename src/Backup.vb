@@ -49,7 +49,9 @@ Public Class Backup
         ' directory. It is saved here and restored after the copies.
         PresentCurDir = CurDir()
         StrWork = SaveFolderName
-        MkDir(StrWork)
+        If Not System.IO.Directory.Exists(StrWork) Then
+            MkDir(StrWork)
+        End If
         StrWork = "ManagePlan.mdb"
         ' For a folder "D:\bk" this gives "D:\bk\ManagePlan.mdb".
         DstFileName = SaveFolderName & "\" & StrWork
@@ -63,10 +65,11 @@ Public Class Backup
         MsgBox("バックアップが終了しました。", MsgBoxStyle.Information)
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         Exit Sub
-' On any error, execution resumes at the line after the failing one. MkDir fails when the folder
-' already exists, so an existing folder is reused.
+' On any error, the backup stops and the error is shown. An existing folder is reused rather
+' than created again.
 ErrorHandler:         '例外処理
-        Resume Next
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
     End Sub
     Private Sub Button4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button4.Click
         ' A cancelled dialog returns "". That clears DataBackupPath and the edit box, and a later
@@ -90,6 +93,8 @@ ErrorHandler:         '例外処理
         If DataBackupPath <> wDataBackupPath Then
             SysSave()
         End If
+        ' Mono raises Closed inside Close, so the flag is set first to end QuitSub there.
+        QuitFlag = True
         Me.Close()
     End Sub
     ''' <summary>
