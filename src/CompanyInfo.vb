@@ -75,6 +75,7 @@ Public Class CompanyInfo
     End Sub
 
     Private Sub CompanyInfo_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        QuitFlag = True
         QuitSub()
     End Sub
 
