@@ -144,10 +144,16 @@ Partial Public Class CostConst
     Private Sub Calc134()
 #Region "比率＞行３列３を計算"
         '比率を算出
-        If Number4.Value = 0.0 Then
+        Dim wkdate As Double
+        If IsDBNull(Number4.Value) Then
+            wkdate = 0
+        Else
+            wkdate = Number4.Value
+        End If
+        If wkdate = 0 Then
             Me.Number134.Value = 0.0
         Else
-            Me.Number134.Value = Number124.Value / Number4.Value
+            Me.Number134.Value = Number124.Value / wkdate
         End If
 #End Region
 
