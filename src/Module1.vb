@@ -466,7 +466,7 @@ ErrorHandler:
         PrintLine(1)
         Print(1, PaperSize)
         PrintLine(1)
-        Print(1, DataBackupPath)
+        Print(1, """" & DataBackupPath & """")
         PrintLine(1)
         ' Change Ver1.4.1 2008/04/18
         Print(1, """" & CompanyNamae & """")
@@ -612,6 +612,7 @@ ErrorHandler:
         grayPen.DashStyle = System.Drawing.Drawing2D.DashStyle.Solid
         'ラインを描く
         e.Graphics.DrawLine(grayPen, LeftOffset + x1 * PrintScale, TopMargin * PrintScale + y1 * PrintScale, LeftOffset + x2 * PrintScale, TopMargin * PrintScale + y2 * PrintScale)
+        grayPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -626,6 +627,7 @@ ErrorHandler:
         grayPen.DashStyle = System.Drawing.Drawing2D.DashStyle.Solid
         'ラインを描く
         e.Graphics.DrawLine(grayPen, LeftOffset + x1 * PrintScale, TopMargin * PrintScale + y1 * PrintScale, LeftOffset + x2 * PrintScale, TopMargin * PrintScale + y2 * PrintScale)
+        grayPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -644,6 +646,7 @@ ErrorHandler:
         e.Graphics.DrawLine(grayPen, LeftOffset + x1 * PrintScale, TopOffset + y2 * PrintScale, LeftOffset + x2 * PrintScale, TopOffset + y2 * PrintScale)
         e.Graphics.DrawLine(grayPen, LeftOffset + x1 * PrintScale, TopOffset + y1 * PrintScale, LeftOffset + x1 * PrintScale, TopOffset + y2 * PrintScale)
         e.Graphics.DrawLine(grayPen, LeftOffset + x2 * PrintScale, TopOffset + y1 * PrintScale, LeftOffset + x2 * PrintScale, TopOffset + y2 * PrintScale)
+        grayPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -661,6 +664,7 @@ ErrorHandler:
         e.Graphics.DrawLine(grayPen, LeftOffset + x1 * PrintScale, TopOffset + y2 * PrintScale, LeftOffset + x2 * PrintScale, TopOffset + y2 * PrintScale)
         e.Graphics.DrawLine(grayPen, LeftOffset + x1 * PrintScale, TopOffset + y1 * PrintScale, LeftOffset + x1 * PrintScale, TopOffset + y2 * PrintScale)
         e.Graphics.DrawLine(grayPen, LeftOffset + x2 * PrintScale, TopOffset + y1 * PrintScale, LeftOffset + x2 * PrintScale, TopOffset + y2 * PrintScale)
+        grayPen.Dispose()
     End Sub
 
     '任意の位置に文字列を描画します
@@ -690,6 +694,8 @@ ErrorHandler:
         e.Graphics.DrawString(str, fnt, drawBrush, _
             LeftOffset + x0 * PrintScale, _
             TopOffset + (y0 * PrintScale + h * PrintScale / 2 - fntHeight / 2))
+        fnt.Dispose()
+        drawBrush.Dispose()
 
     End Sub
 
@@ -721,6 +727,8 @@ ErrorHandler:
         '描画する
         e.Graphics.DrawString(str, fnt, drawBrush, _
            LeftOffset + (x0 * PrintScale + w * PrintScale / 2 - sizeF.Width / 2), TopOffset + (y0 * PrintScale + h * PrintScale / 2 - fntHeight / 2))
+        fnt.Dispose()
+        drawBrush.Dispose()
     End Sub
     '任意の位置に文字列を描画します
     Sub DrawRightStr(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal str As String, ByVal x0 As Single, ByVal y0 As Single, _
@@ -750,5 +758,7 @@ ErrorHandler:
         '描画する
         e.Graphics.DrawString(str, fnt, drawBrush, _
             LeftOffset + (x0 * PrintScale - sizeF.Width), TopOffset + (y0 * PrintScale + h * PrintScale / 2 - fntHeight / 2))
+        fnt.Dispose()
+        drawBrush.Dispose()
     End Sub
 End Module
