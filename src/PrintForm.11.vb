@@ -51,18 +51,23 @@ Partial Public Class PrintForm
         ' class-level arrays, so page 7 must print first in each job.
         If num = 7 Then
             ' The arrays outlive a print job. Clearing them keeps years past a loan term, or left
-            ' from a longer earlier plan, from showing old figures. Total rows 8 and 6 are
-            ' rewritten below.
-            For i = 0 To 7
+            ' from a longer earlier plan, from showing old figures. Total rows 8 and 6, the
+            ' yearly balance and the fund are cleared too.
+            For i = 0 To 8
                 For j = 0 To totalYear - 1
                     income(i, j) = 0
                 Next
             Next
 
-            For i = 0 To 5
+            For i = 0 To 6
                 For j = 0 To totalYear - 1
                     expense(i, j) = 0
                 Next
+            Next
+
+            For j = 0 To totalYear - 1
+                InExp(j) = 0
+                fund(j) = 0
             Next
 
             Nensu1 = 0
