@@ -20,6 +20,7 @@ Public Class SetPrinter
 
     Private wPaperSize As String
     Private wLeftMargin, wTopMargin As Single
+    Private wPrintScale As Double
     Private QuitFlag As Boolean      '  終了用ﾌﾗｸﾞ
 
 #End Region
@@ -68,6 +69,7 @@ Public Class SetPrinter
                 PrintScale = 1.414
 
         End Select
+        wPrintScale = PrintScale
         '********** ﾎﾟｲﾝﾄ2   設定値の取り込み表示
         Me.Number2.Value = TopMargin
         Me.Number3.Value = LeftMargin
@@ -103,6 +105,7 @@ Public Class SetPrinter
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '中止ボタン クリック
+        PrintScale = wPrintScale
         QuitSub()
         QuitFlag = True
     End Sub
@@ -118,6 +121,8 @@ Public Class SetPrinter
     Private Sub QuitSub()
         '終了処理
         If QuitFlag = True Then Exit Sub
+        ' Mono raises Closed inside Close, so the flag is set first to end QuitSub there.
+        QuitFlag = True
         Close()
     End Sub
 #End Region
