@@ -551,17 +551,17 @@ Partial Public Class PrintForm
         Kariiresybtuki2 = Space(3)
         Kariiresybtuki3 = Space2(3)
         ' 建設費等補助額×借入月率
-        Soukanemynngetu = 1000000 * Year1Syukka * 0.01 / 12 / (1 - (1 + (Year1Syukka * 0.01 / 12)) ^ ((-Year1) * 12))
+        Soukanemynngetu = PaymentPerMillion(Year1Syukka, Year1)
         ' This scales the per-million payment to the real principal. For example, 50,000,000 at
         ' 9,202 per million is 460,100 a month, and the next line makes that 5,521,200 a year.
         Soukanemynngetu2 = (Kariiresybtuki * Soukanemynngetu) / 1000000
         Soukanemynngetu3 = Soukanemynngetu2 * 12
         ' 建設費等補助額×借入月率
-        Soukanemynngetu4 = 1000000 * Year1Kenyou * 0.01 / 12 / (1 - (1 + (Year1Kenyou * 0.01 / 12)) ^ ((-Year1) * 12))
+        Soukanemynngetu4 = PaymentPerMillion(Year1Kenyou, Year1)
         Soukanemynngetu5 = (Kariiresybtuki2 * Soukanemynngetu4) / 1000000
         Soukanemynngetu6 = Soukanemynngetu5 * 12
         ' 建設費等補助額×借入月率
-        Soukanemynngetu7 = 1000000 * Year1Sesetu * 0.01 / 12 / (1 - (1 + (Year1Sesetu * 0.01 / 12)) ^ ((-Year4) * 12))
+        Soukanemynngetu7 = PaymentPerMillion(Year1Sesetu, Year4)
         Soukanemynngetu8 = (Kariiresybtuki3 * Soukanemynngetu7) / 1000000
         Soukanemynngetu9 = Soukanemynngetu8 * 12
 
@@ -698,5 +698,13 @@ Partial Public Class PrintForm
         Str = String.Format(NumericFmt(3), Soukanemynngetu9)
         DrawRightStr(e, Str, X3, Y6, h6, pnt8, col)
     End Sub
+
+    ''' <summary>
+    ''' 100万円当たりの月額返済額（年利％、返済年数）。金利か返済年数が0のときは、割賦償還金計算表と同じく0を返す。
+    ''' </summary>
+    Private Function PaymentPerMillion(ByVal rate As Double, ByVal years As Integer) As Double
+        If rate = 0 Or years = 0 Then Return 0
+        Return 1000000 * rate * 0.01 / 12 / (1 - (1 + (rate * 0.01 / 12)) ^ ((-years) * 12))
+    End Function
 
 End Class
