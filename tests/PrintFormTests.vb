@@ -71,6 +71,13 @@ Public Class PrintFormTests
             Assert.Contains("収支試算表", PdfPage(pdf, 8))
             Assert.Contains("13,200", PdfPage(pdf, 8))
             AssertMainUsable(main)
+
+            ' A rate of 0 prints no payment figure that is not a number.
+            Sql("UPDATE TABLE6 SET 施設金利 = 0")
+            pdf = PrintedPdf(Sub() main.MenuPrintOut.PerformClick())
+            For page As Integer = 1 To 10
+                Assert.DoesNotContain("NaN", PdfPage(pdf, page))
+            Next
         Finally
             main.Close()
         End Try

@@ -17,6 +17,14 @@ Public Class SettingsTests
             Assert.Equal(1, Tax_SW)
             Assert.Equal("建築物経営計画書 Version 1.7.2", main.Text)
             Assert.Equal("{0:#,##0}", NumericFmt(3))
+            ' A comma in the backup folder keeps the rest of the file readable.
+            DataBackupPath = "/tmp/a,b"
+            CompanyNamae = "テスト"
+            SysSave()
+            DataBackupPath = "" : CompanyNamae = ""
+            SysLoad()
+            Assert.Equal("/tmp/a,b", DataBackupPath)
+            Assert.Equal("テスト", CompanyNamae)
         Finally
             main.Close()
         End Try
@@ -68,6 +76,7 @@ Public Class SettingsTests
                                           f.Number2.Value = 9
                                           f.Button1.PerformClick()
                                       End Sub))
+            Assert.Equal(1.226!, PrintScale)
             SysLoad()
             Assert.Equal("B4", PaperSize)
             Assert.Equal(5.0!, TopMargin)
@@ -94,6 +103,20 @@ Public Class SettingsTests
             Assert.Equal("database", File.ReadAllText(Path.Combine(target, "ManagePlan.mdb")))
             Assert.Equal(File.ReadAllText(Path.Combine("data", "SYSTEM.DAT")), File.ReadAllText(Path.Combine(target, "SYSTEM.DAT")))
             Assert.Contains("バックアップが終了しました。", messages(0))
+
+            ' A target that cannot be made tells the error instead of a finished backup.
+            Dim blocked As String = Path.Combine(target, "ManagePlan.mdb", "sub")
+            messages.Clear()
+            Run(Sub() main.MenuBackup.PerformClick(),
+                OnForm(Of Backup)(Sub(f)
+                                      f.Edit1.Text = blocked
+                                      f.Button3.PerformClick()
+                                  End Sub),
+                Reply(DialogResult.OK),
+                Reply(DialogResult.OK, messages),
+                OnForm(Of Backup)(Sub(f) f.Button1.PerformClick()))
+            Assert.DoesNotContain("バックアップが終了しました。", messages(0))
+            Assert.False(Directory.Exists(blocked))
         Finally
             main.Close()
         End Try
