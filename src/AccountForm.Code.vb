@@ -17,7 +17,7 @@ Partial Public Class AccountForm
     ''' The form stays hidden while the tables are filled and Init runs, and is shown only once the
     ''' worksheet is built.
     ''' </summary>
-    Private Sub Form9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AccountForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Visible = False              '表示されるまで非表示とする
         Cursor.Current = Cursors.WaitCursor
         '各ボタンのTooltipに内容を表示させる

@@ -42,7 +42,7 @@ Partial Public Class DeleteDB
 #End Region
 
 #Region "削除ボタンをクリック"
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim WAns As Integer
         DeleteFlag = 1
         ' With OKCancel, pressing Esc or closing the box also returns Cancel, so only OK proceeds.
