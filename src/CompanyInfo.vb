@@ -75,7 +75,6 @@ Public Class CompanyInfo
     End Sub
 
     Private Sub CompanyInfo_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
-        QuitFlag = True
         QuitSub()
     End Sub
 
@@ -84,6 +83,8 @@ Public Class CompanyInfo
         If QuitFlag Then
             Exit Sub
         End If
+        ' Mono raises Closed inside Close, so the flag is set first to end QuitSub there.
+        QuitFlag = True
         Me.Close()
     End Sub
     Private Sub MixedControl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit1.TextChanged, Edit2.TextChanged, Edit3.TextChanged, Edit4.TextChanged
