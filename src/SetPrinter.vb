@@ -20,7 +20,7 @@ Public Class SetPrinter
 
     Private wPaperSize As String
     Private wLeftMargin, wTopMargin As Single
-    Private wPrintScale As Double
+    Private wPrintScale As Single
     Private QuitFlag As Boolean      '  終了用ﾌﾗｸﾞ
 
 #End Region
