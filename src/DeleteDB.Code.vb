@@ -55,9 +55,26 @@ Partial Public Class DeleteDB
             ' The delete runs on the UI thread, so the wait cursor covers the whole fill, delete
             ' and update sequence.
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
-            Call DeleteDataBase()
+            ' All nine tables are deleted in one transaction, so a failed update leaves every table as it was.
+            ocnManagePlan.Open()
+            Dim trans As System.Data.Common.DbTransaction = ocnManagePlan.BeginTransaction()
+            For Each oda As System.Data.OleDb.OleDbDataAdapter In New System.Data.OleDb.OleDbDataAdapter() {odaManagePlan1, odaManagePlan2, odaManagePlan3, odaManagePlan4, odaManagePlan5, odaManagePlan6, odaManagePlan7, odaManagePlan8, odaManagePlan9}
+                oda.SelectCommand.Transaction = trans
+                oda.DeleteCommand.Transaction = trans
+            Next
+            Try
+                Call DeleteDataBase()
+                trans.Commit()
+            Catch ex As Exception
+                trans.Rollback()
+                DeleteFlag = 0
+                MsgBox(ex.Message, MsgBoxStyle.Critical, Bukkenmei)
+            End Try
+            ocnManagePlan.Close()
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
-            WAns = MsgBox("削除が完了しました。", MsgBoxStyle.Information, "削除")
+            If DeleteFlag = 1 Then
+                WAns = MsgBox("削除が完了しました。", MsgBoxStyle.Information, "削除")
+            End If
         End If
 
         ' This runs after both OK and Cancel, so DeleteDataBase runs at most once per form

@@ -1,3 +1,5 @@
+Imports System.Collections.Generic
+
 ' The property list of the main window: 新規 and 削除 through DeleteDB.
 Public Class PropertyListTests
 
@@ -56,7 +58,7 @@ Public Class PropertyListTests
     End Sub
 
     <Fact>
-    Public Sub NoAndCancelDeleteNothing()
+    Public Sub NoCancelAndAFailedDeleteDeleteNothing()
         Dim main As FileManage = MainWithTwoProperties()
         Try
             Run(Sub() main.ButtonDelete.PerformClick(),
@@ -66,6 +68,17 @@ Public Class PropertyListTests
                 Reply(DialogResult.Cancel))
             Assert.Equal(9, RowsOf(1))
             Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM 物件Ｍ"))
+            Assert.Equal(2, main.GridBukken.Rows.Count)
+
+            ' A later table that refuses the delete shows the error and leaves every table and the list as they were.
+            Sql("CREATE TRIGGER refuse BEFORE DELETE ON TABLE5 BEGIN SELECT RAISE(ABORT, 'TABLE5 refused'); END")
+            Dim texts As New List(Of String)
+            Run(Sub() main.ButtonDelete.PerformClick(),
+                OnForm(Of DeleteDB)(Sub(f) f.Button1.PerformClick()),
+                Reply(DialogResult.OK),
+                Reply(DialogResult.OK, texts))
+            Assert.Contains("TABLE5 refused", texts(0))
+            Assert.Equal(9, RowsOf(1))
             Assert.Equal(2, main.GridBukken.Rows.Count)
         Finally
             main.Close()
