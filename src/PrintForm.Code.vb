@@ -489,13 +489,18 @@ Partial Public Class PrintForm
         Dim y As Integer
         Dim m As Integer
         Dim d As Integer
+        Dim era As String = "平成"
         With System.DateTime.Now
-            ' Heisei year: subtracting 1988 turns 2000 into 12.
+            ' Heisei year: subtracting 1988 turns 2000 into 12. Reiwa, from 1 May 2019, subtracts 2018.
             y = .Year - 1988
+            If .Date >= #5/1/2019# Then
+                era = "令和"
+                y = .Year - 2018
+            End If
             m = .Month
             d = .Day
         End With
-        DrawLeftStr(e, "平成", 188.5, 125, Normal, pnt10, col)
+        DrawLeftStr(e, era, 188.5, 125, Normal, pnt10, col)
         DrawLeftStr(e, "年", 206, 125, Normal, pnt10, col)
         DrawLeftStr(e, "月", 220, 125, Normal, pnt10, col)
         DrawLeftStr(e, "日", 234, 125, Normal, pnt10, col)

@@ -64,6 +64,9 @@ Public Class PrintFormTests
             Assert.NotEqual("", CurrentPrinterName)
             Dim pdf As String = PrintedPdf(Sub() main.MenuPrintOut.PerformClick())
             Assert.Contains("テストビル", PdfPage(pdf, 1))
+            ' The cover is dated in the current era.
+            Assert.Contains("令和", PdfPage(pdf, 1))
+            Assert.DoesNotContain("平成", PdfPage(pdf, 1))
             Assert.Contains("12,000", PdfPage(pdf, 2))
             Assert.Contains("43,210", PdfPage(pdf, 3))
             Assert.Contains("登記費用", PdfPage(pdf, 4))
