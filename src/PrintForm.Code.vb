@@ -43,6 +43,7 @@ Partial Public Class PrintForm
     ''' be reset to 0 before every Print call.
     ''' </summary>
     Dim num As Integer
+    Dim numMax As Integer
     Dim totalYear As Integer
     Dim Year1 As Integer
     ''' <summary>
@@ -176,6 +177,8 @@ Partial Public Class PrintForm
         If pageMax > 0 Then
             pageMax = pageMax + calendarYear - 1
         End If
+        ' num runs over sections 0 to 6 and the calendarYear pages of section 8, selected or not.
+        numMax = 7 + calendarYear
 
         page = 0
 
@@ -390,9 +393,13 @@ Partial Public Class PrintForm
 
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
 
+        ' A section that is not selected takes no page.
+        Do While num < numMax AndAlso PrintSW(num) = 0
+            num = num + 1
+        Loop
         ' Although written as a loop, each event draws one section and returns with HasMorePages
-        ' True. The loop runs out only once num reaches pageMax, after the last page.
-        Do While num <= pageMax - 1
+        ' True. The loop runs out only once num reaches numMax, after the last page.
+        Do While num <= numMax - 1
             Select Case num
                 Case 0
                     If PrintSW(num) = 1 Then
@@ -436,7 +443,10 @@ Partial Public Class PrintForm
             End Select
 
             num = num + 1
-            If num < pageMax Then
+            Do While num < numMax AndAlso PrintSW(num) = 0
+                num = num + 1
+            Loop
+            If num < numMax Then
                 e.HasMorePages = True
                 Exit Sub
             Else
